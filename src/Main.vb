@@ -1,0 +1,34 @@
+Public Class Main
+
+    ''' <summary>
+    ''' Despite its name, this is the "PR List (Home)" item; it opens the members' list page.
+    ''' </summary>
+    Private Sub ExitToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+        WebBrowser1.Navigate("http://expireddomains.vendor.example/members/")
+    End Sub
+
+    Private Sub ContactToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContactToolStripMenuItem.Click
+        WebBrowser1.Navigate("http://expireddomains.vendor.example/?v=contact")
+    End Sub
+
+    Private Sub SupportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SupportToolStripMenuItem.Click
+        WebBrowser1.Navigate("http://expireddomains.vendor.example/?v=support")
+    End Sub
+
+    ''' <summary>
+    ''' This is the "Free Link Exchange" item.
+    ''' </summary>
+    Private Sub ExitToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem1.Click
+        WebBrowser1.Navigate("http://www.vendor.example")
+    End Sub
+
+    Private Sub MovieTicketsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MovieTicketsToolStripMenuItem.Click
+        WebBrowser1.Navigate("http://www.cinema.example")
+    End Sub
+
+    Private Sub ExitToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem2.Click
+        ' Closing this form ends the program, because the application shuts down once the main
+        ' form closes.
+        Me.Close()
+    End Sub
+End Class
