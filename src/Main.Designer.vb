@@ -23,7 +23,7 @@ Partial Class Main
         Me.WebBrowser1 = New System.Windows.Forms.WebBrowser
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.PRListHomeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ContactToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SupportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ExitToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
@@ -53,16 +53,16 @@ Partial Class Main
         '
         'FileToolStripMenuItem
         '
-        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ExitToolStripMenuItem, Me.ContactToolStripMenuItem, Me.SupportToolStripMenuItem, Me.ExitToolStripMenuItem1, Me.MovieTicketsToolStripMenuItem, Me.ExitToolStripMenuItem2})
+        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PRListHomeToolStripMenuItem, Me.ContactToolStripMenuItem, Me.SupportToolStripMenuItem, Me.ExitToolStripMenuItem1, Me.MovieTicketsToolStripMenuItem, Me.ExitToolStripMenuItem2})
         Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
         Me.FileToolStripMenuItem.Size = New System.Drawing.Size(70, 20)
         Me.FileToolStripMenuItem.Text = "Navigation"
         '
-        'ExitToolStripMenuItem
+        'PRListHomeToolStripMenuItem
         '
-        Me.ExitToolStripMenuItem.Name = "ExitToolStripMenuItem"
-        Me.ExitToolStripMenuItem.Size = New System.Drawing.Size(178, 22)
-        Me.ExitToolStripMenuItem.Text = "PR List (Home)"
+        Me.PRListHomeToolStripMenuItem.Name = "PRListHomeToolStripMenuItem"
+        Me.PRListHomeToolStripMenuItem.Size = New System.Drawing.Size(178, 22)
+        Me.PRListHomeToolStripMenuItem.Text = "PR List (Home)"
         '
         'ContactToolStripMenuItem
         '
@@ -116,7 +116,7 @@ Partial Class Main
     Friend WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PRListHomeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ContactToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SupportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExitToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem

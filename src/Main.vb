@@ -1,9 +1,6 @@
 Public Class Main
 
-    ''' <summary>
-    ''' Despite its name, this is the "PR List (Home)" item; it opens the members' list page.
-    ''' </summary>
-    Private Sub ExitToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+    Private Sub PRListHomeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PRListHomeToolStripMenuItem.Click
         WebBrowser1.Navigate("http://expireddomains.vendor.example/members/")
     End Sub
 
