@@ -26,7 +26,7 @@ Partial Class Main
         Me.PRListHomeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ContactToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SupportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.ExitToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.FreeLinkExchangeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.MovieTicketsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ExitToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
         Me.MenuStrip1.SuspendLayout()
@@ -53,7 +53,7 @@ Partial Class Main
         '
         'FileToolStripMenuItem
         '
-        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PRListHomeToolStripMenuItem, Me.ContactToolStripMenuItem, Me.SupportToolStripMenuItem, Me.ExitToolStripMenuItem1, Me.MovieTicketsToolStripMenuItem, Me.ExitToolStripMenuItem2})
+        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PRListHomeToolStripMenuItem, Me.ContactToolStripMenuItem, Me.SupportToolStripMenuItem, Me.FreeLinkExchangeToolStripMenuItem, Me.MovieTicketsToolStripMenuItem, Me.ExitToolStripMenuItem2})
         Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
         Me.FileToolStripMenuItem.Size = New System.Drawing.Size(70, 20)
         Me.FileToolStripMenuItem.Text = "Navigation"
@@ -76,11 +76,11 @@ Partial Class Main
         Me.SupportToolStripMenuItem.Size = New System.Drawing.Size(178, 22)
         Me.SupportToolStripMenuItem.Text = "Support"
         '
-        'ExitToolStripMenuItem1
+        'FreeLinkExchangeToolStripMenuItem
         '
-        Me.ExitToolStripMenuItem1.Name = "ExitToolStripMenuItem1"
-        Me.ExitToolStripMenuItem1.Size = New System.Drawing.Size(178, 22)
-        Me.ExitToolStripMenuItem1.Text = "Free Link Exchange"
+        Me.FreeLinkExchangeToolStripMenuItem.Name = "FreeLinkExchangeToolStripMenuItem"
+        Me.FreeLinkExchangeToolStripMenuItem.Size = New System.Drawing.Size(178, 22)
+        Me.FreeLinkExchangeToolStripMenuItem.Text = "Free Link Exchange"
         '
         'MovieTicketsToolStripMenuItem
         '
@@ -119,7 +119,7 @@ Partial Class Main
     Friend WithEvents PRListHomeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ContactToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SupportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ExitToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FreeLinkExchangeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MovieTicketsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExitToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
 

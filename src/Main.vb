@@ -12,10 +12,7 @@ Public Class Main
         WebBrowser1.Navigate("http://expireddomains.vendor.example/?v=support")
     End Sub
 
-    ''' <summary>
-    ''' This is the "Free Link Exchange" item.
-    ''' </summary>
-    Private Sub ExitToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem1.Click
+    Private Sub FreeLinkExchangeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FreeLinkExchangeToolStripMenuItem.Click
         WebBrowser1.Navigate("http://www.vendor.example")
     End Sub
 
