@@ -28,7 +28,7 @@ Partial Class Main
         Me.SupportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.FreeLinkExchangeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.MovieTicketsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.ExitToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
+        Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -53,7 +53,7 @@ Partial Class Main
         '
         'FileToolStripMenuItem
         '
-        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PRListHomeToolStripMenuItem, Me.ContactToolStripMenuItem, Me.SupportToolStripMenuItem, Me.FreeLinkExchangeToolStripMenuItem, Me.MovieTicketsToolStripMenuItem, Me.ExitToolStripMenuItem2})
+        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PRListHomeToolStripMenuItem, Me.ContactToolStripMenuItem, Me.SupportToolStripMenuItem, Me.FreeLinkExchangeToolStripMenuItem, Me.MovieTicketsToolStripMenuItem, Me.ExitToolStripMenuItem})
         Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
         Me.FileToolStripMenuItem.Size = New System.Drawing.Size(70, 20)
         Me.FileToolStripMenuItem.Text = "Navigation"
@@ -88,11 +88,11 @@ Partial Class Main
         Me.MovieTicketsToolStripMenuItem.Size = New System.Drawing.Size(178, 22)
         Me.MovieTicketsToolStripMenuItem.Text = "Movie Tickets"
         '
-        'ExitToolStripMenuItem2
+        'ExitToolStripMenuItem
         '
-        Me.ExitToolStripMenuItem2.Name = "ExitToolStripMenuItem2"
-        Me.ExitToolStripMenuItem2.Size = New System.Drawing.Size(178, 22)
-        Me.ExitToolStripMenuItem2.Text = "Exit"
+        Me.ExitToolStripMenuItem.Name = "ExitToolStripMenuItem"
+        Me.ExitToolStripMenuItem.Size = New System.Drawing.Size(178, 22)
+        Me.ExitToolStripMenuItem.Text = "Exit"
         '
         'Main
         '
@@ -121,6 +121,6 @@ Partial Class Main
     Friend WithEvents SupportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FreeLinkExchangeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MovieTicketsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ExitToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
 End Class

@@ -20,7 +20,7 @@ Public Class Main
         WebBrowser1.Navigate("http://www.cinema.example")
     End Sub
 
-    Private Sub ExitToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem2.Click
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
         ' Closing this form ends the program, because the application shuts down once the main
         ' form closes.
         Me.Close()

@@ -27,7 +27,7 @@ Public Class MainTests
     Public Sub ExitClosesTheWindow()
         Dim form As New Main()
         form.Show()
-        form.ExitToolStripMenuItem2.PerformClick()
+        form.ExitToolStripMenuItem.PerformClick()
         Assert.True(form.IsDisposed)
     End Sub
 End Class
